@@ -76,4 +76,9 @@ Public Class Form1Tests
     Public Sub Bureau_ChoosesTheBlockAtBureau1(bureau As String, bureauBlock As String)
         Assert.Equal(Letter(bureauBlock, Explain), Click("LinkLabel10", bureau))
     End Sub
+
+    <Fact>
+    Public Sub InstructionsLink_StartsTheReader()
+        Assert.Null(Record.Exception(Sub() Click("LinkLabel3", Nothing)))
+    End Sub
 End Class
