@@ -11,7 +11,6 @@ Public Class Application
     Public ReadOnly Property Documents As Documents
     Public ReadOnly Property Selection As Selection
     Friend ActiveDocument As Document
-    Private _visible As Boolean
 
     Public Sub New()
         Documents = New Documents(Me)
@@ -19,12 +18,8 @@ Public Class Application
     End Sub
 
     ''' <summary>Setting it True shows the active document: its text goes to standard output.</summary>
-    Public Property Visible As Boolean
-        Get
-            Return _visible
-        End Get
+    Public WriteOnly Property Visible As Boolean
         Set(value As Boolean)
-            _visible = value
             If value Then Console.Write(ActiveDocument.Text.ToString())
         End Set
     End Property
