@@ -28,7 +28,7 @@ Public Class Form1
 
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         ' Each click creates a separate Word Application, so opening several letters starts
@@ -77,7 +77,7 @@ Public Class Form1
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -103,7 +103,7 @@ Public Class Form1
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -122,7 +122,7 @@ Public Class Form1
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -140,7 +140,7 @@ Public Class Form1
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -158,7 +158,7 @@ Public Class Form1
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -176,7 +176,7 @@ Public Class Form1
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -194,7 +194,7 @@ Public Class Form1
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -212,7 +212,7 @@ Public Class Form1
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -231,7 +231,7 @@ Public Class Form1
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application
@@ -249,7 +249,7 @@ Public Class Form1
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
 
         'Change this path for your hard drive *********
-        Dim _WordDoc As New Microsoft.Office.Interop.Word.Document
+        Dim _WordDoc As Microsoft.Office.Interop.Word.Document
 
 
         Dim _WordApp As New Microsoft.Office.Interop.Word.Application

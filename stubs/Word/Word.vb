@@ -60,6 +60,9 @@ Public Class Document
     Friend ReadOnly Text As New StringBuilder()
     Friend ReadOnly Bookmarks As New Dictionary(Of String, Integer)()
 
+    Friend Sub New()
+    End Sub
+
     Public Sub Activate()
         Owner.ActiveDocument = Me
     End Sub
