@@ -1,8 +1,8 @@
 Imports Microsoft.Office.Interop.Word
 ''' <summary>
-''' Collects the consumer's details and bureau choice, then opens a Word template for the clicked
-''' letter and fills it at bookmarks. The designer sets most letter links to Enabled = False, so
-''' their handlers run only after something enables them.
+''' Collects the consumer's details and bureau choice, then makes a new Word document from the
+''' clicked letter's template and fills it at bookmarks. The designer sets most letter links to
+''' Enabled = False, so their handlers run only after something enables them.
 ''' </summary>
 Public Class Form1
 
@@ -38,9 +38,10 @@ Public Class Form1
 
 
         With _WordApp.Documents
-            ' The template path is fixed. Every letter handler below repeats this pattern and
-            ' differs only in the .dot file name.
-            _WordDoc = .Open("C:\Program Files\FendaNix\Complaint.dot")
+            ' Add makes a new document from the template at the fixed path, so the template
+            ' itself stays as it is. Every letter handler below repeats this pattern and differs
+            ' only in the .dot file name.
+            _WordDoc = .Add("C:\Program Files\FendaNix\Complaint.dot")
             ' Activate must come before SetBookMarks because the fill writes through the
             ' application's Selection, not through _WordDoc.
             _WordDoc.Activate()
@@ -85,7 +86,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Inquiries.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Inquiries.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -111,7 +112,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Obsolete.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Obsolete.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -130,7 +131,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Followup.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Followup.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -148,7 +149,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Finalfollowup.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Finalfollowup.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -166,7 +167,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Demand.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Demand.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -184,7 +185,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Consumer.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Consumer.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -202,7 +203,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Explain.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Explain.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -220,7 +221,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Settle.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Settle.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -239,7 +240,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Addition.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Addition.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -257,7 +258,7 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Open("C:\Program Files\FendaNix\Free.dot")
+            _WordDoc = .Add("C:\Program Files\FendaNix\Free.dot")
             _WordDoc.Activate()
             SetBookMarks(_WordApp, GetCreditAddress())
             _WordApp.Visible = True
@@ -303,7 +304,7 @@ Public Class Form1
     'call by reference
     Private Sub SetBookMarks(ByRef _WordApp As _
     Microsoft.Office.Interop.Word.Application, ByVal _sAddress As String)
-        ' Every step acts on the application's Selection, so the template must be the active
+        ' Every step acts on the application's Selection, so the new document must be the active
         ' document. Each GoTo moves the selection to a named bookmark and the TypeText after it
         ' writes there, so each pair must stay together and in order. The template has to define
         ' all seven bookmark names used here.

@@ -33,23 +33,24 @@ Public Class Documents
     End Sub
 
     ''' <summary>
-    ''' Reads the template, taking each [bookmark] marker out and keeping its place, and makes the
-    ''' document the active one. A path on drive C: is read under the folder that DRIVE_C names.
+    ''' Makes a new document from the template, taking each [bookmark] marker out and keeping its
+    ''' place, and makes the document the active one; the template file is left as it is. A path
+    ''' on drive C: is read under the folder that DRIVE_C names.
     ''' </summary>
-    Public Function Open(FileName As String) As Document
-        Dim onDisk As String = FileName
+    Public Function Add(Template As String) As Document
+        Dim onDisk As String = Template
         If onDisk.StartsWith("C:", StringComparison.OrdinalIgnoreCase) Then
             onDisk = Environment.GetEnvironmentVariable("DRIVE_C") & onDisk.Substring(2)
         End If
-        Dim template As String = File.ReadAllText(onDisk.Replace("\"c, Path.DirectorySeparatorChar))
+        Dim contents As String = File.ReadAllText(onDisk.Replace("\"c, Path.DirectorySeparatorChar))
         Dim document As New Document With {.Owner = _application}
         Dim copied As Integer = 0
-        For Each marker As Match In Regex.Matches(template, "\[(\w+)\]")
-            document.Text.Append(template, copied, marker.Index - copied)
+        For Each marker As Match In Regex.Matches(contents, "\[(\w+)\]")
+            document.Text.Append(contents, copied, marker.Index - copied)
             document.Bookmarks(marker.Groups(1).Value) = document.Text.Length
             copied = marker.Index + marker.Length
         Next
-        document.Text.Append(template, copied, template.Length - copied)
+        document.Text.Append(contents, copied, contents.Length - copied)
         document.Activate()
         Return document
     End Function
