@@ -38,17 +38,23 @@ Public Class Form1
 
 
         With _WordApp.Documents
-            ' Add makes a new document from the template at the fixed path, so the template
-            ' itself stays as it is. Every letter handler below repeats this pattern and differs
-            ' only in the .dot file name.
-            _WordDoc = .Add("C:\Program Files\FendaNix\Complaint.dot")
-            ' Activate must come before SetBookMarks because the fill writes through the
-            ' application's Selection, not through _WordDoc.
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            ' Word is made visible only after every bookmark is filled, so the user first sees the
-            ' finished letter. Closing it is left to the user.
-            _WordApp.Visible = True
+            Try
+                ' Add makes a new document from the template at the fixed path, so the template
+                ' itself stays as it is. Every letter handler below repeats this pattern and differs
+                ' only in the .dot file name.
+                _WordDoc = .Add("C:\Program Files\FendaNix\Complaint.dot")
+                ' Activate must come before SetBookMarks because the fill writes through the
+                ' application's Selection, not through _WordDoc.
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                ' Word is made visible only after every bookmark is filled, so the user first sees the
+                ' finished letter. Closing it is left to the user.
+                _WordApp.Visible = True
+            Catch
+                ' A failed open or fill quits the hidden Word before the error goes on.
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
 
     End Sub
@@ -86,10 +92,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Inquiries.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Inquiries.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -112,10 +123,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Obsolete.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Obsolete.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -131,10 +147,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Followup.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Followup.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -149,10 +170,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Finalfollowup.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Finalfollowup.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -167,10 +193,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Demand.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Demand.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -185,10 +216,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Consumer.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Consumer.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -203,10 +239,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Explain.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Explain.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -221,10 +262,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Settle.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Settle.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -240,10 +286,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Addition.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Addition.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
     End Sub
 
@@ -258,10 +309,15 @@ Public Class Form1
 
         With _WordApp.Documents
 
-            _WordDoc = .Add("C:\Program Files\FendaNix\Free.dot")
-            _WordDoc.Activate()
-            SetBookMarks(_WordApp, GetCreditAddress())
-            _WordApp.Visible = True
+            Try
+                _WordDoc = .Add("C:\Program Files\FendaNix\Free.dot")
+                _WordDoc.Activate()
+                SetBookMarks(_WordApp, GetCreditAddress())
+                _WordApp.Visible = True
+            Catch
+                _WordApp.Quit(False)
+                Throw
+            End Try
         End With
 
     End Sub

@@ -23,6 +23,11 @@ Public Class Application
             If value Then Console.Write(ActiveDocument.Text.ToString())
         End Set
     End Property
+
+    ''' <summary>Ends this Word and drops its document; the stand-in saves nothing.</summary>
+    Public Sub Quit(SaveChanges As Object)
+        ActiveDocument = Nothing
+    End Sub
 End Class
 
 Public Class Documents
